@@ -1,0 +1,161 @@
+Imports System.Reflection.Emit
+Imports System.Reflection
+Imports System.Text
+
+Friend NotInheritable Class DynamicProxyFactory
+    Private _moduleBuilder As ModuleBuilder
+    Private _typeCache As Hashtable = New Hashtable
+
+    Public ContainingModule As [Module]
+
+    Public Sub New()
+
+        Dim name As String
+        Dim assemblyName As AssemblyName
+        Dim assemblyBuilder As AssemblyBuilder
+        Dim modules As [Module]()
+
+        Dim id As Guid = Guid.NewGuid()
+        name = id.ToString
+        assemblyName = New AssemblyName(name)
+        assemblyName.Version = New Version("1.0.0.0")
+        assemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(assemblyName, AssemblyBuilderAccess.Run)
+        Me._moduleBuilder = assemblyBuilder.DefineDynamicModule(name, False)
+
+        modules = Me._moduleBuilder.Assembly.GetModules()
+        Me.ContainingModule = modules(0)
+
+    End Sub
+
+    Friend Function GetOrCreateDelegateType(ByVal name As String, ByVal returnType As Type,
+                           ByVal parameterTypes As Type()) As Type
+
+        Dim key As String = BuildTypeKey(returnType, parameterTypes)
+        Dim delegateType As Type
+
+        delegateType = _typeCache.Item(key)
+
+        If (delegateType Is Nothing) Then
+
+            delegateType = Me.DefineDelegateType(name, returnType, parameterTypes)
+            _typeCache.Item(key) = delegateType
+
+        End If
+
+        Return delegateType
+
+    End Function
+
+    Friend Function CreateInvokerType(ByVal method As DynamicMethod,
+                        ByVal delegateType As Type) As Object
+
+        Dim typeName As String
+        Dim typeBuilder As TypeBuilder
+        Dim methodType As Type
+        Dim typeType As Type
+        Dim methodField As FieldBuilder
+        Dim typeField As FieldBuilder
+        Dim baseConstructor As ConstructorInfo
+        Dim il As ILGenerator
+        Dim createDelegate As MethodInfo
+
+        Dim id As Guid = Guid.NewGuid()
+        typeName = id.ToString
+
+        typeBuilder = _moduleBuilder.DefineType(typeName,
+                            TypeAttributes.Public Or TypeAttributes.Sealed Or TypeAttributes.AutoClass,
+                            GetType(Object))
+
+
+        methodType = GetType(DynamicMethod)
+        typeType = GetType(Type)
+        methodField = typeBuilder.DefineField(typeName.Substring(0, 4), methodType, FieldAttributes.Private)
+        typeField = typeBuilder.DefineField(typeName.Substring(4, 4), typeType, FieldAttributes.Private)
+
+        baseConstructor = GetType(Object).GetConstructor(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
+                                            Nothing, New Type() {}, Nothing)
+        il = typeBuilder.DefineConstructor(MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig,
+                                    CallingConventions.Standard, {methodType, typeType}).GetILGenerator()
+        il.Emit(OpCodes.Ldarg_0)
+        il.Emit(OpCodes.Call, baseConstructor)
+        il.Emit(OpCodes.Ldarg_0)
+        il.Emit(OpCodes.Ldarg_1)
+        il.Emit(OpCodes.Stfld, methodField)
+        il.Emit(OpCodes.Ldarg_0)
+        il.Emit(OpCodes.Ldarg_2)
+        il.Emit(OpCodes.Stfld, typeField)
+        il.Emit(OpCodes.Ret)
+
+        il = typeBuilder.DefineMethod(method.Name,
+                               MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig,
+                               GetType([Delegate]), {GetType(Object)}).GetILGenerator()
+
+        createDelegate = GetType(DynamicMethod).GetMethod("CreateDelegate",
+                                                 BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
+                                                 Nothing, {GetType(Type), GetType(Object)}, Nothing)
+        il.Emit(OpCodes.Ldarg_0)
+        il.Emit(OpCodes.Ldfld, methodField)
+        il.Emit(OpCodes.Ldarg_0)
+        il.Emit(OpCodes.Ldfld, typeField)
+        il.Emit(OpCodes.Ldarg_1)
+        il.Emit(OpCodes.Callvirt, createDelegate)
+        il.Emit(OpCodes.Ret)
+
+        Return Activator.CreateInstance(typeBuilder.CreateType(), method, delegateType)
+
+    End Function
+
+    Private Function DefineDelegateType(ByVal name As String, ByVal returnType As Type,
+                         ByVal parameterTypes As Type()) As Type
+
+        Dim typeBuilder As TypeBuilder
+
+        typeBuilder = _moduleBuilder.DefineType(name,
+                            TypeAttributes.Public Or TypeAttributes.Sealed Or TypeAttributes.AutoClass,
+                            GetType(System.MulticastDelegate))
+
+        typeBuilder.DefineConstructor(MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig Or MethodAttributes.RTSpecialName,
+                             CallingConventions.Standard, {GetType(Object), GetType(IntPtr)}).SetImplementationFlags(MethodImplAttributes.CodeTypeMask)
+
+        typeBuilder.DefineMethod("Invoke",
+                        MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.Virtual Or MethodAttributes.HideBySig Or MethodAttributes.VtableLayoutMask,
+                        returnType, parameterTypes).SetImplementationFlags(MethodImplAttributes.CodeTypeMask)
+
+        Return typeBuilder.CreateType()
+
+    End Function
+
+    Private Shared Function BuildTypeKey(ByVal returnType As Type,
+                                ByVal parameterTypes As Type()) As String
+
+        Dim builder As StringBuilder
+        Dim types As Type()
+        Dim index As Integer
+        Dim current As Type
+        Dim count As Integer = parameterTypes.Length
+
+        If (count = 0) Then
+
+            Return returnType.FullName
+
+        End If
+
+        builder = New StringBuilder()
+        types = parameterTypes
+        index = 0
+
+        Do While (index < types.Length)
+
+            current = types(index)
+            builder.Append(current.FullName)
+            index = (index + 1)
+
+        Loop
+
+        builder.Append(returnType.FullName)
+
+        Return builder.ToString()
+
+    End Function
+
+End Class
