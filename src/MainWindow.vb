@@ -3,6 +3,6 @@ Partial Friend Class MainWindow
     ''' <summary>
     ''' Class-level Dim declares these fields Private, visible only inside MainWindow.
     ''' </summary>
-    Dim key As StringTable
+    Dim key As TokenTable
     Dim tempkey As VersionInfo
 End Class
