@@ -3,4 +3,8 @@
 ''' </summary>
 Public Class DetailsForm
 
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+
 End Class
