@@ -1,8 +1,11 @@
 Public Class CoreTests
 
     <Fact>
-    Public Sub StartIsMainWindow()
+    Public Sub StartIsMainWindowWithItsRightClickMenu()
         Assert.Equal(GetType(App.MainWindow), GetType(App.MainWindow).Assembly.EntryPoint.DeclaringType)
+        Using window As New App.MainWindow()
+            Assert.Same(window.ContextMenuStrip97, window.ContextMenuStrip)
+        End Using
     End Sub
 
     <Fact>

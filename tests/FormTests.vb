@@ -8,7 +8,7 @@ Public Class FormTests
     Public Shared ReadOnly Property Forms As TheoryData(Of Type)
         Get
             Return New TheoryData(Of Type) From {GetType(App.AboutForm), GetType(App.AnimatedPictureForm), GetType(App.AvatarPickerForm),
-                GetType(App.DetailsForm), GetType(App.EntryForm), GetType(App.MainForm), GetType(App.PromptForm)}
+                GetType(App.DetailsForm), GetType(App.EntryForm), GetType(App.MainForm), GetType(App.PromptForm), GetType(App.MainWindow)}
         End Get
     End Property
 
