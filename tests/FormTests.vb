@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.CompilerServices
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class FormTests
