@@ -74,7 +74,7 @@ Friend NotInheritable Class DynamicProxyFactory
 
         baseConstructor = GetType(Object).GetConstructor(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
                                             Nothing, New Type() {}, Nothing)
-        il = typeBuilder.DefineConstructor(MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig,
+        il = typeBuilder.DefineConstructor(MethodAttributes.Public Or MethodAttributes.HideBySig,
                                     CallingConventions.Standard, {methodType, typeType}).GetILGenerator()
         il.Emit(OpCodes.Ldarg_0)
         il.Emit(OpCodes.Call, baseConstructor)
@@ -87,7 +87,7 @@ Friend NotInheritable Class DynamicProxyFactory
         il.Emit(OpCodes.Ret)
 
         il = typeBuilder.DefineMethod(method.Name,
-                               MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig,
+                               MethodAttributes.Public Or MethodAttributes.HideBySig,
                                GetType([Delegate]), {GetType(Object)}).GetILGenerator()
 
         createDelegate = GetType(DynamicMethod).GetMethod("CreateDelegate",
@@ -114,12 +114,12 @@ Friend NotInheritable Class DynamicProxyFactory
                             TypeAttributes.Public Or TypeAttributes.Sealed Or TypeAttributes.AutoClass,
                             GetType(System.MulticastDelegate))
 
-        typeBuilder.DefineConstructor(MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.HideBySig Or MethodAttributes.RTSpecialName,
-                             CallingConventions.Standard, {GetType(Object), GetType(IntPtr)}).SetImplementationFlags(MethodImplAttributes.CodeTypeMask)
+        typeBuilder.DefineConstructor(MethodAttributes.Public Or MethodAttributes.HideBySig Or MethodAttributes.RTSpecialName,
+                             CallingConventions.Standard, {GetType(Object), GetType(IntPtr)}).SetImplementationFlags(MethodImplAttributes.Runtime)
 
         typeBuilder.DefineMethod("Invoke",
-                        MethodAttributes.FamANDAssem Or MethodAttributes.Family Or MethodAttributes.Virtual Or MethodAttributes.HideBySig Or MethodAttributes.VtableLayoutMask,
-                        returnType, parameterTypes).SetImplementationFlags(MethodImplAttributes.CodeTypeMask)
+                        MethodAttributes.Public Or MethodAttributes.Virtual Or MethodAttributes.HideBySig Or MethodAttributes.NewSlot,
+                        returnType, parameterTypes).SetImplementationFlags(MethodImplAttributes.Runtime)
 
         Return typeBuilder.CreateType()
 
