@@ -13,17 +13,14 @@ Friend NotInheritable Class DynamicProxyFactory
         Dim name As String
         Dim assemblyName As AssemblyName
         Dim assemblyBuilder As AssemblyBuilder
-        Dim modules As [Module]()
 
-        Dim id As Guid = Guid.NewGuid()
-        name = id.ToString
+        name = Guid.NewGuid().ToString
         assemblyName = New AssemblyName(name)
         assemblyName.Version = New Version("1.0.0.0")
         assemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(assemblyName, AssemblyBuilderAccess.Run)
         Me._moduleBuilder = assemblyBuilder.DefineDynamicModule(name, False)
 
-        modules = Me._moduleBuilder.Assembly.GetModules()
-        Me.ContainingModule = modules(0)
+        Me.ContainingModule = Me._moduleBuilder.Assembly.GetModules()(0)
 
     End Sub
 
@@ -51,31 +48,25 @@ Friend NotInheritable Class DynamicProxyFactory
 
         Dim typeName As String
         Dim typeBuilder As TypeBuilder
-        Dim methodType As Type
-        Dim typeType As Type
         Dim methodField As FieldBuilder
         Dim typeField As FieldBuilder
         Dim baseConstructor As ConstructorInfo
         Dim il As ILGenerator
         Dim createDelegate As MethodInfo
 
-        Dim id As Guid = Guid.NewGuid()
-        typeName = id.ToString
+        typeName = Guid.NewGuid().ToString
 
         typeBuilder = _moduleBuilder.DefineType(typeName,
                             TypeAttributes.Public Or TypeAttributes.Sealed Or TypeAttributes.AutoClass,
                             GetType(Object))
 
-
-        methodType = GetType(DynamicMethod)
-        typeType = GetType(Type)
-        methodField = typeBuilder.DefineField(typeName.Substring(0, 4), methodType, FieldAttributes.Private)
-        typeField = typeBuilder.DefineField(typeName.Substring(4, 4), typeType, FieldAttributes.Private)
+        methodField = typeBuilder.DefineField(typeName.Substring(0, 4), GetType(DynamicMethod), FieldAttributes.Private)
+        typeField = typeBuilder.DefineField(typeName.Substring(4, 4), GetType(Type), FieldAttributes.Private)
 
         baseConstructor = GetType(Object).GetConstructor(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic,
                                             Nothing, New Type() {}, Nothing)
         il = typeBuilder.DefineConstructor(MethodAttributes.Public Or MethodAttributes.HideBySig,
-                                    CallingConventions.Standard, {methodType, typeType}).GetILGenerator()
+                                    CallingConventions.Standard, {GetType(DynamicMethod), GetType(Type)}).GetILGenerator()
         il.Emit(OpCodes.Ldarg_0)
         il.Emit(OpCodes.Call, baseConstructor)
         il.Emit(OpCodes.Ldarg_0)
@@ -129,26 +120,21 @@ Friend NotInheritable Class DynamicProxyFactory
                                 ByVal parameterTypes As Type()) As String
 
         Dim builder As StringBuilder
-        Dim types As Type()
         Dim index As Integer
-        Dim current As Type
-        Dim count As Integer = parameterTypes.Length
 
-        If (count = 0) Then
+        If (parameterTypes.Length = 0) Then
 
             Return returnType.FullName
 
         End If
 
         builder = New StringBuilder()
-        types = parameterTypes
         index = 0
 
-        Do While (index < types.Length)
+        Do While (index < parameterTypes.Length)
 
-            current = types(index)
-            builder.Append(current.FullName)
-            index = (index + 1)
+            builder.Append(parameterTypes(index).FullName)
+            index += 1
 
         Loop
 
